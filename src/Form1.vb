@@ -19,12 +19,17 @@ Public Class Form1
         If seApp.ActiveDocumentType <> DocumentTypeConstants.igPartDocument Then MessageBox.Show("Works in a Part document.") : End
         seDoc = seApp.ActiveDocument
         seFs = seDoc.DesignEdgebarFeatures
-        ' Redraw stays off until the first checkbox change turns it back on.
+        If seFs Is Nothing Then MessageBox.Show("Works in a Part document.") : End
+        ' Redraw stays off until the first checkbox change, or closing the window, turns it back on.
         seApp.ScreenUpdating = False
         ' The designer sets each checkbox to Checked before Load runs, which raises CheckedChanged
         ' while seFs is still Nothing; the handlers do nothing until this flag is set.
         bInit = True
 
+    End Sub
+
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        seApp.ScreenUpdating = True
     End Sub
 
     Private Sub chkPlanar_CheckedChanged(sender As Object, e As EventArgs) Handles chkPlanar.CheckedChanged

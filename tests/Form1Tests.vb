@@ -22,11 +22,13 @@ Public Class Form1Tests
     End Function
 
     <Fact>
-    Public Sub StartOnPartTurnsRedrawOffAndChangesNoFeature()
+    Public Sub StartOnPartTurnsRedrawOffUntilClosedAndChangesNoFeature()
         Using frm As New Form1
             Assert.Empty(Asked)
             frm.Show()
             Assert.Equal({"ScreenUpdating = False"}, Asked)
+            frm.Close()
+            Assert.Equal({"ScreenUpdating = True"}, Asked)
         End Using
     End Sub
 
